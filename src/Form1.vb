@@ -14,9 +14,6 @@ Public Class Form1
         ' relative path resolves against the working directory.
         DsXML.Clear()
         DsXML.ReadXml("links.xml", XmlReadMode.InferSchema)
-        Dim resXml As String
-        resXml = DsXML.GetXml
-        cbLinks.DisplayMember = resXml
 
     End Sub
 
@@ -71,9 +68,6 @@ Public Class Form1
         If varLbUpdate = 1 Then
             DsXML.Clear()
             DsXML.ReadXml("links.xml", XmlReadMode.InferSchema)
-            Dim resXml As String
-            resXml = DsXML.GetXml
-            cbLinks.DisplayMember = resXml
             ' Cleared so each request reloads the file only once.
             varLbUpdate = 0
         End If
