@@ -28,7 +28,6 @@ Partial Public Class frmAdd
         Me.txtDescription.Location = New System.Drawing.Point(80, 8)
         Me.txtDescription.Name = "txtDescription"
         Me.txtDescription.Size = New System.Drawing.Size(192, 20)
-        Me.txtDescription.TabIndex = 0
         '
         'lblLink
         '
@@ -41,20 +40,17 @@ Partial Public Class frmAdd
         Me.txtLink.Location = New System.Drawing.Point(80, 32)
         Me.txtLink.Name = "txtLink"
         Me.txtLink.Size = New System.Drawing.Size(192, 20)
-        Me.txtLink.TabIndex = 1
         '
         'btnAdd
         '
         Me.btnAdd.Location = New System.Drawing.Point(116, 60)
         Me.btnAdd.Name = "btnAdd"
-        Me.btnAdd.TabIndex = 2
         Me.btnAdd.Text = "Add"
         '
         'btnCancel
         '
         Me.btnCancel.Location = New System.Drawing.Point(196, 60)
         Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.TabIndex = 3
         Me.btnCancel.Text = "Cancel"
         '
         'frmAdd

@@ -26,21 +26,18 @@ Partial Public Class frmOptions
         Me.nudOpacity.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.nudOpacity.Name = "nudOpacity"
         Me.nudOpacity.Size = New System.Drawing.Size(64, 20)
-        Me.nudOpacity.TabIndex = 0
         Me.nudOpacity.Value = New Decimal(New Integer() {100, 0, 0, 0})
         '
         'btnOK
         '
         Me.btnOK.Location = New System.Drawing.Point(8, 36)
         Me.btnOK.Name = "btnOK"
-        Me.btnOK.TabIndex = 1
         Me.btnOK.Text = "OK"
         '
         'btnCancel
         '
         Me.btnCancel.Location = New System.Drawing.Point(88, 36)
         Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.TabIndex = 2
         Me.btnCancel.Text = "Cancel"
         '
         'frmOptions
