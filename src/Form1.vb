@@ -13,7 +13,7 @@ Public Class Form1
         ' Clear first so reading the file replaces the rows rather than adding duplicates; the
         ' relative path resolves against the working directory.
         DsXML.Clear()
-        DsXML.ReadXml("links.xml", XmlReadMode.InferSchema)
+        If IO.File.Exists("links.xml") Then DsXML.ReadXml("links.xml", XmlReadMode.InferSchema)
 
     End Sub
 

@@ -12,8 +12,8 @@ Public Class frmAdd
         End If
 
         Dim ds As New dsXML
-        ds.ReadXml("links.xml", XmlReadMode.InferSchema)
-        ds.links.Rows.Add(ds.links.Compute("Max(linkID)", "") + 1, txtDescription.Text, txtLink.Text)
+        If IO.File.Exists("links.xml") Then ds.ReadXml("links.xml", XmlReadMode.InferSchema)
+        ds.links.Rows.Add(Val(ds.links.Compute("Max(linkID)", "").ToString) + 1, txtDescription.Text, txtLink.Text)
         ds.WriteXml("links.xml")
         varLbUpdate = 1
         Me.Close()

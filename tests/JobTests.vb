@@ -34,6 +34,14 @@ Public Class JobTests
         main.ContextMenu.MenuItems.Cast(Of MenuItem).First(Function(m) m.Text = menu).PerformClick()
     End Sub
 
+    Private Sub AddWiki()
+        Dim add As New frmAdd
+        add.Show()
+        add.Controls("txtDescription").Text = "Wiki"
+        add.Controls("txtLink").Text = "http://wiki.org/"
+        Click(add, "btnAdd")
+    End Sub
+
     ''' <summary>Pumps messages, so that timers tick, until done holds or ten seconds pass.</summary>
     Private Function WaitFor(ByVal done As Func(Of Boolean)) As Boolean
         Dim stopAt As DateTime = DateTime.Now.AddSeconds(10)
@@ -82,14 +90,21 @@ Public Class JobTests
 
     <Fact>
     Public Sub AddWritesTheNextLinkIDAndTheTimerListsIt()
-        Dim add As New frmAdd
-        add.Show()
-        add.Controls("txtDescription").Text = "Wiki"
-        add.Controls("txtLink").Text = "http://wiki.org/"
-        Click(add, "btnAdd")
+        AddWiki()
         Assert.Contains("<linkID>6</linkID>", File.ReadAllText("links.xml"))
         Assert.True(WaitFor(Function() Links.Items.Count = 3))
         Assert.Equal("Wiki", Links.GetItemText(Links.Items(2)))
+    End Sub
+
+    <Fact>
+    Public Sub WithoutLinksXmlTheListStartsEmptyAndAddWritesLinkID1()
+        File.Delete("links.xml")
+        Using fresh As New Form1
+            fresh.Show()
+            Assert.Equal(0, CType(fresh.Controls("cbLinks"), ComboBox).Items.Count)
+        End Using
+        AddWiki()
+        Assert.Contains("<linkID>1</linkID>", File.ReadAllText("links.xml"))
     End Sub
 
     <Fact>
